@@ -59,6 +59,10 @@ Public Class Form1
         End With
 
     End Sub
+
+    Private Sub btnSair_Click(sender As Object, e As EventArgs) Handles btnSair.Click
+        Me.Close()
+    End Sub
 End Class
 
 ''' <summary>
