@@ -6,7 +6,6 @@ Namespace My
     Partial Friend Class MyApplication
 
         'Makes Form1 the main form that the compiler's Sub Main opens.
-        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.Assembly_Info_vbn.Form1
         End Sub
