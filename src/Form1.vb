@@ -58,6 +58,7 @@ Public Class Form1
 
         End With
 
+        myOpenDialog.Dispose()
     End Sub
 
     Private Sub btnSair_Click(sender As Object, e As EventArgs) Handles btnSair.Click
