@@ -89,8 +89,6 @@ Public Class InformacaoAssembly
 
     Public ReadOnly Property Version() As String
         Get
-            Dim s As String = String.Empty
-
             Dim v As Version = assembly.GetName.Version
 
             If Not v Is Nothing Then
